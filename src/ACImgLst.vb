@@ -1,0 +1,39 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Drawing
+Imports System.ComponentModel
+Imports System.Windows.Forms
+
+Public Class ACImgLst
+    Inherits System.Windows.Forms.PictureBox
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Public Function LoadImg(ByVal ImgName As String) As Bitmap
+        Dim ACCreatu As Bitmap
+        ' Lookup is case-sensitive and prefixed, so "Logo.bmp" reads "ImgLst.Logo.bmp";
+        ' Me.GetType() makes a subclass search its own library.
+        ACCreatu = New System.Drawing.Bitmap(Me.GetType().Assembly.GetManifestResourceStream("ImgLst." + ImgName))
+        LoadImg = ACCreatu
+        Exit Function
+    End Function
+
+    Public Function LoadIco(ByVal ImgName As String) As Icon
+        Dim ACCreatu As Icon
+        ' Same naming rule as LoadImg applies to icon resources.
+        ACCreatu = New System.Drawing.Icon(Me.GetType().Assembly.GetManifestResourceStream("ImgLst." + ImgName))
+        LoadIco = ACCreatu
+        Exit Function
+    End Function
+
+End Class

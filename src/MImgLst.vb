@@ -1,0 +1,27 @@
+Partial Public Class MImgLst
+Inherits System.Windows.Forms.PictureBox
+
+	Public Sub New()
+		MyBase.New()
+
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+
+		'Add any initialization after the InitializeComponent() call
+
+	End Sub
+
+Public Function LoadImg(ByVal ImgName AS String) As Bitmap
+      ' ImgName needs its file extension; an unknown name yields no resource stream and fails
+      ' here.
+      Dim img As Bitmap = New Bitmap(Me.GetType().Assembly.GetManifestResourceStream("ImgLst." + ImgName))
+      return img
+End Function
+
+Public Function LoadIco(ByVal ImgName AS String) As Icon
+      ' Same resource name rule as LoadImg.
+      Dim img AS Icon = New Icon(Me.GetType().Assembly.GetManifestResourceStream("ImgLst." + ImgName))
+      return img
+End Function
+
+End Class
