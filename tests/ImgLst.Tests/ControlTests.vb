@@ -9,27 +9,30 @@ Public Class ControlTests
         Return Image.FromFile(path).Size
     End Function
 
+    ' A control's LoadImg and LoadIco return the embedded bitmap and icon of these file names.
+    Private Shared Sub AssertLoads(ByVal loadImg As Func(Of String, Bitmap), ByVal loadIco As Func(Of String, Icon), ByVal bmpName As String, ByVal icoName As String)
+        Assert.Equal(FileSize(bmpName), loadImg(bmpName).Size)
+        Assert.Equal(FileSize(icoName), loadIco(icoName).Size)
+    End Sub
+
     <Fact>
     Public Sub ACImgLstLoadsEmbeddedBitmapAndIcon()
         Using control As New ACImgLst()
-            Assert.Equal(FileSize("Logo.bmp"), control.LoadImg("Logo.bmp").Size)
-            Assert.Equal(FileSize("DD.ico"), control.LoadIco("DD.ico").Size)
+            AssertLoads(AddressOf control.LoadImg, AddressOf control.LoadIco, "Logo.bmp", "DD.ico")
         End Using
     End Sub
 
     <Fact>
     Public Sub MImgLstLoadsEmbeddedBitmapAndIcon()
         Using control As New MImgLst()
-            Assert.Equal(FileSize("emo_smile.bmp"), control.LoadImg("emo_smile.bmp").Size)
-            Assert.Equal(FileSize("DDR.ico"), control.LoadIco("DDR.ico").Size)
+            AssertLoads(AddressOf control.LoadImg, AddressOf control.LoadIco, "emo_smile.bmp", "DDR.ico")
         End Using
     End Sub
 
     <Fact>
     Public Sub TTImgLstLoadsEmbeddedBitmapAndIcon()
         Using control As New TTImgLst()
-            Assert.Equal(FileSize("open.bmp"), control.LoadImg("open.bmp").Size)
-            Assert.Equal(FileSize("DD.ico"), control.LoadIco("DD.ico").Size)
+            AssertLoads(AddressOf control.LoadImg, AddressOf control.LoadIco, "open.bmp", "DD.ico")
         End Using
     End Sub
 
