@@ -22,8 +22,8 @@ Public Class ACImgLst
     Public Function LoadImg(ByVal ImgName As String) As Bitmap
         Dim ACCreatu As Bitmap
         ' Lookup is case-sensitive and prefixed, so "Logo.bmp" reads "ImgLst.Logo.bmp";
-        ' Me.GetType() makes a subclass search its own library.
-        ACCreatu = New System.Drawing.Bitmap(Me.GetType().Assembly.GetManifestResourceStream("ImgLst." + ImgName))
+        ' GetType(ACImgLst) makes a subclass search this library too.
+        ACCreatu = New System.Drawing.Bitmap(GetType(ACImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
         LoadImg = ACCreatu
         Exit Function
     End Function
@@ -31,7 +31,7 @@ Public Class ACImgLst
     Public Function LoadIco(ByVal ImgName As String) As Icon
         Dim ACCreatu As Icon
         ' Same naming rule as LoadImg applies to icon resources.
-        ACCreatu = New System.Drawing.Icon(Me.GetType().Assembly.GetManifestResourceStream("ImgLst." + ImgName))
+        ACCreatu = New System.Drawing.Icon(GetType(ACImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
         LoadIco = ACCreatu
         Exit Function
     End Function

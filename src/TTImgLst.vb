@@ -10,14 +10,14 @@ Public Class TTImgLst
         Dim stream As System.IO.Stream
         ' Resource names are "ImgLst." plus the case-sensitive file name, such as
         ' "ImgLst.open.bmp"; unknown names return Nothing.
-        stream = Me.GetType().Assembly.GetManifestResourceStream("ImgLst." & ImgName)
+        stream = GetType(TTImgLst).Assembly.GetManifestResourceStream("ImgLst." & ImgName)
         Return New Bitmap(stream)
     End Function
 
     Public Function LoadIco(ByVal ImgName As String) As Icon
         Dim stream As System.IO.Stream
         ' Same naming rule as LoadImg, so ImgName must include the extension.
-        stream = Me.GetType().Assembly.GetManifestResourceStream("ImgLst." & ImgName)
+        stream = GetType(TTImgLst).Assembly.GetManifestResourceStream("ImgLst." & ImgName)
         Return New Icon(stream)
     End Function
 

@@ -36,6 +36,28 @@ Public Class ControlTests
         End Using
     End Sub
 
+    Private Class DerivedACImgLst
+        Inherits ACImgLst
+    End Class
+
+    Private Class DerivedMImgLst
+        Inherits MImgLst
+    End Class
+
+    Private Class DerivedTTImgLst
+        Inherits TTImgLst
+    End Class
+
+    ' A control derived in another assembly still reads the library's own images.
+    <Fact>
+    Public Sub DerivedControlsLoadLibraryImages()
+        Using ac As New DerivedACImgLst(), m As New DerivedMImgLst(), tt As New DerivedTTImgLst()
+            AssertLoads(AddressOf ac.LoadImg, AddressOf ac.LoadIco, "Logo.bmp", "DD.ico")
+            AssertLoads(AddressOf m.LoadImg, AddressOf m.LoadIco, "Logo.bmp", "DD.ico")
+            AssertLoads(AddressOf tt.LoadImg, AddressOf tt.LoadIco, "Logo.bmp", "DD.ico")
+        End Using
+    End Sub
+
     <Fact>
     Public Sub LoadImgNeedsExactFileName()
         Using ac As New ACImgLst(), m As New MImgLst(), tt As New TTImgLst()
