@@ -58,6 +58,13 @@ Public Class ControlTests
         End Using
     End Sub
 
+    ' My.Resources reads the same images through the compiled resource ImgLst.Resources.
+    <Fact>
+    Public Sub MyResourcesReturnsTypedImages()
+        Assert.Equal(FileSize("Logo.bmp"), Global.ImgLst.My.Resources.Logo.Size)
+        Assert.Equal(FileSize("DD.ico"), Global.ImgLst.My.Resources.DD.Size)
+    End Sub
+
     <Fact>
     Public Sub LoadImgNeedsExactFileName()
         Using ac As New ACImgLst(), m As New MImgLst(), tt As New TTImgLst()
