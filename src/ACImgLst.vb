@@ -22,7 +22,7 @@ Public Class ACImgLst
     Public Function LoadImg(ByVal ImgName As String) As Bitmap
         Dim ACCreatu As Bitmap
         ' Lookup is case-sensitive and prefixed, so "Logo.bmp" reads "ImgLst.Logo.bmp";
-        ' GetType(ACImgLst) makes a subclass search this library too.
+        ' GetType(ACImgLst) makes a subclass search this library, not its own.
         ACCreatu = New System.Drawing.Bitmap(GetType(ACImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
         LoadImg = ACCreatu
         Exit Function
