@@ -20,20 +20,14 @@ Public Class ACImgLst
     End Sub
 
     Public Function LoadImg(ByVal ImgName As String) As Bitmap
-        Dim ACCreatu As Bitmap
         ' Lookup is case-sensitive and prefixed, so "Logo.bmp" reads "ImgLst.Logo.bmp";
         ' GetType(ACImgLst) makes a subclass search this library, not its own.
-        ACCreatu = New System.Drawing.Bitmap(GetType(ACImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
-        LoadImg = ACCreatu
-        Exit Function
+        Return New System.Drawing.Bitmap(GetType(ACImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
     End Function
 
     Public Function LoadIco(ByVal ImgName As String) As Icon
-        Dim ACCreatu As Icon
         ' Same naming rule as LoadImg applies to icon resources.
-        ACCreatu = New System.Drawing.Icon(GetType(ACImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
-        LoadIco = ACCreatu
-        Exit Function
+        Return New System.Drawing.Icon(GetType(ACImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
     End Function
 
 End Class
