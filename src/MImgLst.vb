@@ -14,14 +14,12 @@ Inherits System.Windows.Forms.PictureBox
 Public Function LoadImg(ByVal ImgName AS String) As Bitmap
       ' ImgName needs its file extension; an unknown name yields no resource stream and fails
       ' here.
-      Dim img As Bitmap = New Bitmap(GetType(MImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
-      return img
+      return New Bitmap(GetType(MImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
 End Function
 
 Public Function LoadIco(ByVal ImgName AS String) As Icon
       ' Same resource name rule as LoadImg.
-      Dim img AS Icon = New Icon(GetType(MImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
-      return img
+      return New Icon(GetType(MImgLst).Assembly.GetManifestResourceStream("ImgLst." + ImgName))
 End Function
 
 End Class

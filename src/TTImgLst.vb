@@ -7,18 +7,14 @@ Public Class TTImgLst
     End Sub
 
     Public Function LoadImg(ByVal ImgName As String) As Bitmap
-        Dim stream As System.IO.Stream
         ' Resource names are "ImgLst." plus the case-sensitive file name, such as
-        ' "ImgLst.open.bmp"; unknown names return Nothing.
-        stream = GetType(TTImgLst).Assembly.GetManifestResourceStream("ImgLst." & ImgName)
-        Return New Bitmap(stream)
+        ' "ImgLst.open.bmp"; an unknown name finds no resource and fails here.
+        Return New Bitmap(GetType(TTImgLst).Assembly.GetManifestResourceStream("ImgLst." & ImgName))
     End Function
 
     Public Function LoadIco(ByVal ImgName As String) As Icon
-        Dim stream As System.IO.Stream
         ' Same naming rule as LoadImg, so ImgName must include the extension.
-        stream = GetType(TTImgLst).Assembly.GetManifestResourceStream("ImgLst." & ImgName)
-        Return New Icon(stream)
+        Return New Icon(GetType(TTImgLst).Assembly.GetManifestResourceStream("ImgLst." & ImgName))
     End Function
 
 
